@@ -1,0 +1,26 @@
+Imports System.Runtime.InteropServices
+Imports Xunit
+
+Public Class Module1Tests
+
+    Private Delegate Function WindowProcedure(ByVal hwnd As Long, ByVal msg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+
+    <Fact>
+    Public Sub WndProcSwallowsFocusMessagesAndHandsOthersToThePreviousProcedure()
+        Dim received As New List(Of Long())
+        Dim previous As WindowProcedure = Function(hwnd, msg, wParam, lParam)
+                                              received.Add({hwnd, msg, wParam, lParam})
+                                              Return hwnd * 1000 + msg * 100 + wParam * 10 + lParam
+                                          End Function
+        Module1.pOldWindProc = Marshal.GetFunctionPointerForDelegate(previous).ToInt64()
+
+        Assert.Equal(0L, Module1.WndProc(4, Module1.WM_SETFOCUS, 2, 3))
+        Assert.Equal(0L, Module1.WndProc(4, Module1.WM_KILLFOCUS, 2, 3))
+        Assert.Empty(received)
+
+        Assert.Equal(4523L, Module1.WndProc(4, 5, 2, 3))
+        Assert.Equal({4L, 5L, 2L, 3L}, Assert.Single(received))
+        GC.KeepAlive(previous)
+    End Sub
+
+End Class
