@@ -6,8 +6,8 @@ Module Module1
     Public Const GWL_WNDPROC = -4&
 
     Public Declare Function CallWindowProc Lib "user32" Alias _
-        "CallWindowProcA" (ByVal lpPrevWndFunc&, ByVal hwnd&, _
-        ByVal msg&, ByVal wParam&, ByVal lParam&) As Long
+        "CallWindowProcA" (ByVal lpPrevWndFunc As IntPtr, ByVal hwnd As IntPtr, _
+        ByVal msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
 
 
     Public Declare Function SetWindowLong Lib "user32" Alias _

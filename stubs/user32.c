@@ -1,10 +1,10 @@
 /* Stand-in for Windows' user32 on this machine: only CallWindowProcA, which Module1.WndProc calls. */
 #include <stdint.h>
 
-typedef int64_t (*window_procedure)(int64_t hwnd, int64_t msg, int64_t wParam, int64_t lParam);
+typedef intptr_t (*window_procedure)(intptr_t hwnd, uint32_t msg, intptr_t wParam, intptr_t lParam);
 
 /* Hands the message to the window procedure at lpPrevWndFunc and returns its answer. */
-int64_t CallWindowProcA(int64_t lpPrevWndFunc, int64_t hwnd, int64_t msg, int64_t wParam, int64_t lParam)
+intptr_t CallWindowProcA(window_procedure lpPrevWndFunc, intptr_t hwnd, uint32_t msg, intptr_t wParam, intptr_t lParam)
 {
-    return ((window_procedure)(intptr_t)lpPrevWndFunc)(hwnd, msg, wParam, lParam);
+    return lpPrevWndFunc(hwnd, msg, wParam, lParam);
 }

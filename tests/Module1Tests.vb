@@ -3,14 +3,14 @@ Imports Xunit
 
 Public Class Module1Tests
 
-    Private Delegate Function WindowProcedure(ByVal hwnd As Long, ByVal msg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+    Private Delegate Function WindowProcedure(ByVal hwnd As IntPtr, ByVal msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
 
     <Fact>
     Public Sub WndProcSwallowsFocusMessagesAndHandsOthersToThePreviousProcedure()
         Dim received As New List(Of Long())
         Dim previous As WindowProcedure = Function(hwnd, msg, wParam, lParam)
-                                              received.Add({hwnd, msg, wParam, lParam})
-                                              Return hwnd * 1000 + msg * 100 + wParam * 10 + lParam
+                                              received.Add({hwnd.ToInt64(), msg, wParam.ToInt64(), lParam.ToInt64()})
+                                              Return New IntPtr(hwnd.ToInt64() * 1000 + msg * 100 + wParam.ToInt64() * 10 + lParam.ToInt64())
                                           End Function
         Module1.pOldWindProc = Marshal.GetFunctionPointerForDelegate(previous).ToInt64()
 
